@@ -34,9 +34,10 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("C:\App\bin\Debug", "C:\App\Flash\Debug")>
+    <InlineData("C:\binarios\bin\App\bin\Debug", "C:\binarios\bin\App\Flash\Debug")>
     <InlineData("/home/app/bin/Debug", "/home/app/bin/Debug")>
     <InlineData("C:\App\Bin\Debug", "C:\App\Bin\Debug")>
-    Public Sub GetCaminhoFlashReplacesOnlyBackslashBin(caminho As String, esperado As String)
+    Public Sub GetCaminhoFlashReplacesOnlyTheLastBinFolder(caminho As String, esperado As String)
         Assert.Equal(esperado, getCaminhoFlash(caminho))
     End Sub
 End Class
